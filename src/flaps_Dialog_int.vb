@@ -1,0 +1,145 @@
+Public Class flaps_Dialog_int
+    Dim working_dir As String
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        save_reg()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+    Public Sub save_reg()
+        Dim myStreamWriter As System.IO.StreamWriter
+        ' Overwrites the whole file with exactly six "name>==>regex" lines, each ended by CR only,
+        ' which is what Load splits on.
+        myStreamWriter = New System.IO.StreamWriter(working_dir & "\config\int.rgx")
+        myStreamWriter.Write(TextBox_n1.Text & ">==>" & TextBox_r1.Text & Chr(13))
+        myStreamWriter.Write(TextBox_n2.Text & ">==>" & TextBox_r2.Text & Chr(13))
+        myStreamWriter.Write(TextBox_n3.Text & ">==>" & TextBox_r3.Text & Chr(13))
+        myStreamWriter.Write(TextBox_n4.Text & ">==>" & TextBox_r4.Text & Chr(13))
+        myStreamWriter.Write(TextBox_n5.Text & ">==>" & TextBox_r5.Text & Chr(13))
+        myStreamWriter.Write(TextBox_n6.Text & ">==>" & TextBox_r6.Text & Chr(13))
+        myStreamWriter.Close()
+    End Sub
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub flaps_Dialog_int_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim myStreamReader As System.IO.StreamReader
+        Dim tmp3, tmp4 As String, anzahl As Integer
+        ' Split replaces these arrays, so the declared sizes limit nothing.
+        Dim aout(2) As String
+        Dim Public_Arr_reg(10) As String
+        ' Taken from the current directory at load time, not the program's folder; save_reg writes
+        ' back to the same place.
+        working_dir = System.Environment.CurrentDirectory().ToString
+
+        Try
+            myStreamReader = New System.IO.StreamReader(working_dir & "\config\int.rgx")
+        Catch exc As System.IO.IOException
+            MessageBox.Show("Error: Can't open INI file")
+            Exit Sub
+        End Try
+
+
+        tmp3 = myStreamReader.ReadToEnd
+
+        myStreamReader.Close()
+        If Len(tmp3) = 0 Then
+            MessageBox.Show("Error: Can't read INI file")
+            Exit Sub
+
+        End If
+
+        ' Six CR-terminated lines split into seven pieces; the last is empty and falls to Case
+        ' Else, so it never reaches aout(1).
+        Public_Arr_reg = Split(tmp3, Chr(13))
+        For Each tmp4 In Public_Arr_reg
+            anzahl += 1
+            ' Each of the first six lines must hold ">==>", since aout(1) is read. A separator
+            ' inside the name or regex shifts or cuts the text on reload.
+            aout = Split(tmp4, ">==>")
+
+            Select Case anzahl
+
+                Case 1
+                    TextBox_n1.Text = aout(0)
+                    TextBox_r1.Text = aout(1)
+
+                Case 2
+                    TextBox_n2.Text = aout(0)
+                    TextBox_r2.Text = aout(1)
+
+                Case 3
+                    TextBox_n3.Text = aout(0)
+                    TextBox_r3.Text = aout(1)
+
+                Case 4
+                    TextBox_n4.Text = aout(0)
+                    TextBox_r4.Text = aout(1)
+
+                Case 5
+                    TextBox_n5.Text = aout(0)
+                    TextBox_r5.Text = aout(1)
+
+                Case 6
+                    TextBox_n6.Text = aout(0)
+                    TextBox_r6.Text = aout(1)
+
+                Case Else
+                    Exit Sub
+
+            End Select
+        Next
+
+    End Sub
+
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        save_reg()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Public_int_reg_name = TextBox_n1.Text
+        Public_int_reg_regex = TextBox_r1.Text
+        save_reg()
+        ' DialogResult is left unset here, so a modal caller does not see OK, though the choice
+        ' and the file are already saved.
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Public_int_reg_name = TextBox_n2.Text
+        Public_int_reg_regex = TextBox_r2.Text
+        save_reg()
+        Me.Close()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Public_int_reg_name = TextBox_n3.Text
+        Public_int_reg_regex = TextBox_r3.Text
+        save_reg()
+        Me.Close()
+    End Sub
+
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Public_int_reg_name = TextBox_n4.Text
+        Public_int_reg_regex = TextBox_r4.Text
+        save_reg()
+        Me.Close()
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Public_int_reg_name = TextBox_n5.Text
+        Public_int_reg_regex = TextBox_r5.Text
+        save_reg()
+        Me.Close()
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Public_int_reg_name = TextBox_n6.Text
+        Public_int_reg_regex = TextBox_r6.Text
+        save_reg()
+        Me.Close()
+    End Sub
+End Class
