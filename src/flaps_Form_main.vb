@@ -173,8 +173,8 @@ Public Class flaps_Form_main
             ' and the new output fills the current ones.
             mac_table2(int_temp) = mac_table1(int_temp)
             int_table2(int_temp) = int_table1(int_temp)
-            line_index2 = line_index1
         Next
+        line_index2 = line_index1
         line_index1 = 0
         'looking for flaps in output
         temp_table = Split(str_host_output, vbCr)
@@ -184,6 +184,7 @@ Public Class flaps_Form_main
                 str_line = str_temp
                 str_line = Replace(str_line, vbLf, "")
                 str_line = Trim(str_line)
+                found_index = False
                 ' ElseIf means a line containing the interface OID text is never also checked for
                 ' the MAC OID text.
                 If InStr(str_line, Public_oid_int) > 0 Then

@@ -48,11 +48,11 @@ Partial Class flaps_dialog_help
             "MAC info: the current, minimum and maximum number of addresses." & vbCrLf & _
             "Int names: how many interface names are loaded; green when loaded, red when not." & vbCrLf & vbCrLf & _
             "History line, one sign a poll:" & vbCrLf & _
-            "  .   no output (timeout)" & vbCrLf & _
             "  =   as many addresses as before" & vbCrLf & _
             "  +   more addresses than before" & vbCrLf & _
             "  -   fewer addresses than before" & vbCrLf & _
-            "  nF  n flaps in that poll" & vbCrLf & vbCrLf & _
+            "  nF  n flaps in that poll" & vbCrLf & _
+            "A poll with no output (timeout) adds a . to the text window." & vbCrLf & vbCrLf & _
             "Menus" & vbCrLf & _
             "  File -> Exit: closes flaps." & vbCrLf & _
             "  Edit -> Clear counters: sets the counters back to 0. Clear text: empties the text window and the history line." & vbCrLf & _
