@@ -20,7 +20,13 @@ Public Class flaps_Dialog1_int_des
         ' loader reads back. For example, name "x", OID "1.2.3" and separator "-" become
         ' "x>==>1.2.3>==>-" followed by CR. A field that itself contains ">==>" or a carriage
         ' return will shift the fields when the file is read back.
-        Dim stm As New StreamWriter(working_dir & "\config\int_des.rgx")
+        Dim stm As StreamWriter
+        Try
+            stm = New StreamWriter(working_dir & "\config\int_des.rgx")
+        Catch ex As IOException
+            MessageBox.Show("Error: Can't write INI file")
+            Exit Sub
+        End Try
         stm.Write(TextBox_n1.Text & ">==>" & TextBox_r1.Text & ">==>" & TextBox_s1.Text & Chr(13))
         stm.Write(TextBox_n2.Text & ">==>" & TextBox_r2.Text & ">==>" & TextBox_s2.Text & Chr(13))
         stm.Write(TextBox_n3.Text & ">==>" & TextBox_r3.Text & ">==>" & TextBox_s3.Text & Chr(13))
@@ -57,6 +63,8 @@ Public Class flaps_Dialog1_int_des
         For Each st In ss
             li = li + 1
             sa = Split(st, ">==>")
+            ' Fields missing from a row leave their boxes empty.
+            ReDim Preserve sa(2)
             Select Case li
                 Case 1
                     TextBox_n1.Text = sa(0)

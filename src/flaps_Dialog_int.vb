@@ -9,7 +9,12 @@ Public Class flaps_Dialog_int
         Dim myStreamWriter As System.IO.StreamWriter
         ' Overwrites the whole file with exactly six "name>==>regex" lines, each ended by CR only,
         ' which is what Load splits on.
-        myStreamWriter = New System.IO.StreamWriter(working_dir & "\config\int.rgx")
+        Try
+            myStreamWriter = New System.IO.StreamWriter(working_dir & "\config\int.rgx")
+        Catch exc As System.IO.IOException
+            MessageBox.Show("Error: Can't write INI file")
+            Exit Sub
+        End Try
         myStreamWriter.Write(TextBox_n1.Text & ">==>" & TextBox_r1.Text & Chr(13))
         myStreamWriter.Write(TextBox_n2.Text & ">==>" & TextBox_r2.Text & Chr(13))
         myStreamWriter.Write(TextBox_n3.Text & ">==>" & TextBox_r3.Text & Chr(13))
@@ -55,9 +60,10 @@ Public Class flaps_Dialog_int
         Public_Arr_reg = Split(tmp3, Chr(13))
         For Each tmp4 In Public_Arr_reg
             anzahl += 1
-            ' Each of the first six lines must hold ">==>", since aout(1) is read. A separator
-            ' inside the name or regex shifts or cuts the text on reload.
+            ' A line without ">==>" leaves its regex box empty. A separator inside the name or
+            ' regex shifts or cuts the text on reload.
             aout = Split(tmp4, ">==>")
+            ReDim Preserve aout(1)
 
             Select Case anzahl
 

@@ -16,7 +16,13 @@ Public Class flaps_Dialog_mac
 
         ' Opening the file this way replaces its contents, so all six rows are rewritten every
         ' time.
-        Dim objWriter As New System.IO.StreamWriter(FILE_NAME)
+        Dim objWriter As System.IO.StreamWriter
+        Try
+            objWriter = New System.IO.StreamWriter(FILE_NAME)
+        Catch ex As System.IO.IOException
+            MessageBox.Show("Error: Can't write INI file")
+            Return
+        End Try
 
         ' Each row is name>==>regex ended by vbCr. Load splits on these same two strings, so a
         ' name or regex containing either one will not read back into the same boxes.
@@ -69,8 +75,9 @@ Public Class flaps_Dialog_mac
         For Each s In arr ' Each lines go to the string S, the string S is clipped into peaces in str_list()
             rowcount = rowcount + 1 ' counts the lines
 
-            ' Each of the first six lines must contain ">==>", or str_list(1) does not exist.
+            ' A line without ">==>" leaves its regex box empty.
             str_list = Split(s, ">==>") ' Spliting the lines to peaces
+            ReDim Preserve str_list(1)
 
             Select Case rowcount
                 Case 1

@@ -17,7 +17,13 @@ Public Class flaps_Dialog_oid
     ''' "&gt;==&gt;" or vbCr moves the later fields on the next load.
     ''' </summary>
     Sub save_reg()
-        Dim objWriter As New System.IO.StreamWriter(working_dir & "\config\oid.rgx")
+        Dim objWriter As System.IO.StreamWriter
+        Try
+            objWriter = New System.IO.StreamWriter(working_dir & "\config\oid.rgx")
+        Catch Excep As System.IO.IOException
+            MessageBox.Show("Error: Can't write INI file")
+            Exit Sub
+        End Try
         objWriter.Write(TextBox_n1.Text & ">==>" & TextBox_o1_1.Text & ">==>" & TextBox_is1.Text & ">==>" & TextBox_o2_1.Text & ">==>" & TextBox_ms1.Text & ">==>" & TextBox_o3_1.Text & ">==>" & TextBox_vs1.Text & vbCr)
         objWriter.Write(TextBox_n2.Text & ">==>" & TextBox_o1_2.Text & ">==>" & TextBox_is2.Text & ">==>" & TextBox_o2_2.Text & ">==>" & TextBox_ms2.Text & ">==>" & TextBox_o3_2.Text & ">==>" & TextBox_vs2.Text & vbCr)
         objWriter.Write(TextBox_n3.Text & ">==>" & TextBox_o1_3.Text & ">==>" & TextBox_is3.Text & ">==>" & TextBox_o2_3.Text & ">==>" & TextBox_ms3.Text & ">==>" & TextBox_o3_3.Text & ">==>" & TextBox_vs3.Text & vbCr)
@@ -61,9 +67,9 @@ Public Class flaps_Dialog_oid
         Dim x As String
         For Each x In tmp2
             i = i + 1
-            ' Each of the first six rows must split into at least seven parts, since indexes 0 to
-            ' 6 are read without a length check.
+            ' Fields missing from one of the first six rows leave their boxes empty.
             tmp1 = Split(x, ">==>")
+            ReDim Preserve tmp1(6)
             Select Case i
                 Case 1
                     TextBox_n1.Text = tmp1(0)
@@ -140,15 +146,15 @@ Public Class flaps_Dialog_oid
         Public_oid_name = TextBox_n1.Text
         flaps_Dialog_options.TextBox_oid_reg.Text = TextBox_n1.Text
         Public_oid_oid = TextBox_o1_1.Text
-        ' Drops the first five characters of the OID text, so the text must be at least five
-        ' characters long or Substring throws. For example, "1.3.6.1.2.1" gives ".1.2.1".
-        Public_oid_int = Public_oid_oid.Substring(5)
+        ' Drops the first five characters of the OID text; a shorter or empty text gives "". For
+        ' example, "1.3.6.1.2.1" gives ".1.2.1".
+        Public_oid_int = Mid(Public_oid_oid, 6)
         Public_oid_int_separator = TextBox_is1.Text
         Public_oid_oid2 = TextBox_o2_1.Text
-        Public_oid_mac = Public_oid_oid2.Substring(5)
+        Public_oid_mac = Mid(Public_oid_oid2, 6)
         Public_oid_mac_separator = TextBox_ms1.Text
         Public_oid_oid3 = TextBox_o3_1.Text
-        Public_oid_vlan = Public_oid_oid3.Substring(5)
+        Public_oid_vlan = Mid(Public_oid_oid3, 6)
         Public_oid_vlan_separator = TextBox_vs1.Text
         save_reg()
         ' Closes without setting DialogResult, so a caller using ShowDialog gets Cancel even
@@ -163,13 +169,13 @@ Public Class flaps_Dialog_oid
         Public_oid_name = TextBox_n2.Text
         flaps_Dialog_options.TextBox_oid_reg.Text = TextBox_n2.Text
         Public_oid_oid = TextBox_o1_2.Text
-        Public_oid_int = Public_oid_oid.Substring(5)
+        Public_oid_int = Mid(Public_oid_oid, 6)
         Public_oid_int_separator = TextBox_is2.Text
         Public_oid_oid2 = TextBox_o2_2.Text
-        Public_oid_mac = Public_oid_oid2.Substring(5)
+        Public_oid_mac = Mid(Public_oid_oid2, 6)
         Public_oid_mac_separator = TextBox_ms2.Text
         Public_oid_oid3 = TextBox_o3_2.Text
-        Public_oid_vlan = Public_oid_oid3.Substring(5)
+        Public_oid_vlan = Mid(Public_oid_oid3, 6)
         Public_oid_vlan_separator = TextBox_vs2.Text
         save_reg()
         Me.Close()
@@ -182,13 +188,13 @@ Public Class flaps_Dialog_oid
         Public_oid_name = TextBox_n3.Text
         flaps_Dialog_options.TextBox_oid_reg.Text = TextBox_n3.Text
         Public_oid_oid = TextBox_o1_3.Text
-        Public_oid_int = Public_oid_oid.Substring(5)
+        Public_oid_int = Mid(Public_oid_oid, 6)
         Public_oid_int_separator = TextBox_is3.Text
         Public_oid_oid2 = TextBox_o2_3.Text
-        Public_oid_mac = Public_oid_oid2.Substring(5)
+        Public_oid_mac = Mid(Public_oid_oid2, 6)
         Public_oid_mac_separator = TextBox_ms3.Text
         Public_oid_oid3 = TextBox_o3_3.Text
-        Public_oid_vlan = Public_oid_oid3.Substring(5)
+        Public_oid_vlan = Mid(Public_oid_oid3, 6)
         Public_oid_vlan_separator = TextBox_vs3.Text
         save_reg()
         Me.Close()
@@ -201,13 +207,13 @@ Public Class flaps_Dialog_oid
         Public_oid_name = TextBox_n4.Text
         flaps_Dialog_options.TextBox_oid_reg.Text = TextBox_n4.Text
         Public_oid_oid = TextBox_o1_4.Text
-        Public_oid_int = Public_oid_oid.Substring(5)
+        Public_oid_int = Mid(Public_oid_oid, 6)
         Public_oid_int_separator = TextBox_is4.Text
         Public_oid_oid2 = TextBox_o2_4.Text
-        Public_oid_mac = Public_oid_oid2.Substring(5)
+        Public_oid_mac = Mid(Public_oid_oid2, 6)
         Public_oid_mac_separator = TextBox_ms4.Text
         Public_oid_oid3 = TextBox_o3_4.Text
-        Public_oid_vlan = Public_oid_oid3.Substring(5)
+        Public_oid_vlan = Mid(Public_oid_oid3, 6)
         Public_oid_vlan_separator = TextBox_vs4.Text
         save_reg()
         Me.Close()
@@ -220,13 +226,13 @@ Public Class flaps_Dialog_oid
         Public_oid_name = TextBox_n5.Text
         flaps_Dialog_options.TextBox_oid_reg.Text = TextBox_n5.Text
         Public_oid_oid = TextBox_o1_5.Text
-        Public_oid_int = Public_oid_oid.Substring(5)
+        Public_oid_int = Mid(Public_oid_oid, 6)
         Public_oid_int_separator = TextBox_is5.Text
         Public_oid_oid2 = TextBox_o2_5.Text
-        Public_oid_mac = Public_oid_oid2.Substring(5)
+        Public_oid_mac = Mid(Public_oid_oid2, 6)
         Public_oid_mac_separator = TextBox_ms5.Text
         Public_oid_oid3 = TextBox_o3_5.Text
-        Public_oid_vlan = Public_oid_oid3.Substring(5)
+        Public_oid_vlan = Mid(Public_oid_oid3, 6)
         Public_oid_vlan_separator = TextBox_vs5.Text
         save_reg()
         Me.Close()
@@ -239,13 +245,13 @@ Public Class flaps_Dialog_oid
         Public_oid_name = TextBox_n6.Text
         flaps_Dialog_options.TextBox_oid_reg.Text = TextBox_n6.Text
         Public_oid_oid = TextBox_o1_6.Text
-        Public_oid_int = Public_oid_oid.Substring(5)
+        Public_oid_int = Mid(Public_oid_oid, 6)
         Public_oid_int_separator = TextBox_is6.Text
         Public_oid_oid2 = TextBox_o2_6.Text
-        Public_oid_mac = Public_oid_oid2.Substring(5)
+        Public_oid_mac = Mid(Public_oid_oid2, 6)
         Public_oid_mac_separator = TextBox_ms6.Text
         Public_oid_oid3 = TextBox_o3_6.Text
-        Public_oid_vlan = Public_oid_oid3.Substring(5)
+        Public_oid_vlan = Mid(Public_oid_oid3, 6)
         Public_oid_vlan_separator = TextBox_vs6.Text
         save_reg()
         Me.Close()

@@ -41,6 +41,13 @@ Public Class flaps_Dialog_options
 
     End Sub
 
+    ''' <summary>
+    ''' However the dialog closes, Menu_load_int_names follows the stored method again.
+    ''' </summary>
+    Private Sub flaps_Dialog_options_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        flaps_Form_main.Menu_load_int_names.Enabled = (connection_method = "snmp")
+    End Sub
+
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
@@ -62,7 +69,8 @@ Public Class flaps_Dialog_options
 
     ''' <summary>
     ''' This fires on both check and uncheck. Selecting any other method unchecks SNMP, which
-    ''' enables the login and CLI fields and disables the main form's Menu_load_int_names.
+    ''' enables the login and CLI fields and disables the main form's Menu_load_int_names while
+    ''' the dialog is open.
     ''' </summary>
     Private Sub RadioButton_snmp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_snmp.CheckedChanged
         If RadioButton_snmp.Checked = True Then
@@ -119,20 +127,25 @@ Public Class flaps_Dialog_options
             ' Clearing first stops a shorter list from leaving old strings behind. For example, 5
             ' saved entries followed by 3 new ones would otherwise keep slots 3 and 4.
             Array.Clear(public_int_names_to_parse, 0, public_int_names_to_parse.Length)
-            ' The array is never resized here, so it must be at least as long as the list.
+            ' The array grows when the list is longer than it.
+            If ListBox_int_name_to_parse.Items.Count > public_int_names_to_parse.Length Then ReDim public_int_names_to_parse(ListBox_int_name_to_parse.Items.Count - 1)
             ListBox_int_name_to_parse.Items.CopyTo(public_int_names_to_parse, 0)
 
 
             ' This overwrites the whole file with the current list.
-            Dim ffile As New System.IO.StreamWriter(working_dir & "\config\int_name_parser.rgx")
-            Dim j As Integer
-            For j = 0 To public_int_names_to_parse.Length - 1
-                ' Empty slots are skipped, and each entry ends with a lone carriage return.
-                If Len(public_int_names_to_parse(j)) > 0 Then
-                    ffile.Write(public_int_names_to_parse(j) & vbCr)
-                End If
-            Next
-            ffile.Close()
+            Try
+                Dim ffile As New System.IO.StreamWriter(working_dir & "\config\int_name_parser.rgx")
+                Dim j As Integer
+                For j = 0 To public_int_names_to_parse.Length - 1
+                    ' Empty slots are skipped, and each entry ends with a lone carriage return.
+                    If Len(public_int_names_to_parse(j)) > 0 Then
+                        ffile.Write(public_int_names_to_parse(j) & vbCr)
+                    End If
+                Next
+                ffile.Close()
+            Catch ex As System.IO.IOException
+                MessageBox.Show("Error: Can't write INI file")
+            End Try
         End If
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK

@@ -141,8 +141,8 @@ Public Class flaps_Form_main
         End Try
         If connection_test = False Then
             ' Poll period in ms is the typed seconds times 1000 plus 200. For example "2" gives
-            ' 2200. A non-numeric entry makes CDbl throw.
-            Timer1.Interval = CDbl(TextBox_time_bp.Text) * 1000 + 200
+            ' 2200. Val reads an empty or non-numeric entry as 0.
+            Timer1.Interval = Val(TextBox_time_bp.Text) * 1000 + 200
         End If
         TextBox_connection_status.Text = "Reciving output"
         'read the output of the shell file
@@ -492,19 +492,19 @@ Public Class flaps_Form_main
 
             temp_table = Split(file_content, vbCr)
             str_line = temp_table(0)
-            ' oid.rgx needs at least 7 fields. Fields 1, 3 and 5 must be longer than five
-            ' characters, since their first five characters are dropped to form the text searched
-            ' for in the output.
+            ' oid.rgx has 7 fields; missing ones are left empty. Fields 1, 3 and 5 lose their first
+            ' five characters to form the text searched for in the output.
             str_part = Split(str_line, ">==>")
+            ReDim Preserve str_part(6)
             Public_oid_name = str_part(0)
             Public_oid_oid = str_part(1)
-            Public_oid_int = Public_oid_oid.Substring(5)
+            Public_oid_int = Mid(Public_oid_oid, 6)
             Public_oid_int_separator = str_part(2)
             Public_oid_oid2 = str_part(3)
-            Public_oid_mac = Public_oid_oid2.Substring(5)
+            Public_oid_mac = Mid(Public_oid_oid2, 6)
             Public_oid_mac_separator = str_part(4)
             Public_oid_oid3 = str_part(5)
-            Public_oid_vlan = Public_oid_oid3.Substring(5)
+            Public_oid_vlan = Mid(Public_oid_oid3, 6)
             Public_oid_vlan_separator = str_part(6)
 
 
@@ -530,9 +530,9 @@ Public Class flaps_Form_main
         Else
             temp_table = Split(file_content, vbCr)
             str_line = temp_table(0)
-            ' int.rgx and mac.rgx need at least 2 fields and int_des.rgx at least 3, or the
-            ' indexing throws.
+            ' int.rgx and mac.rgx have 2 fields and int_des.rgx 3; missing ones are left empty.
             str_part = Split(str_line, ">==>")
+            ReDim Preserve str_part(6)
             Public_int_reg_name = str_part(0)
             Public_int_reg_regex = str_part(1)
 
@@ -560,6 +560,7 @@ Public Class flaps_Form_main
             temp_table = Split(file_content, vbCr)
             str_line = temp_table(0)
             str_part = Split(str_line, ">==>")
+            ReDim Preserve str_part(6)
             Public_oid_int_des_name = str_part(0)
             Public_oid_int_des_oid = str_part(1)
             Public_oid_int_des_seperator = str_part(2)
@@ -590,6 +591,7 @@ Public Class flaps_Form_main
             temp_table = Split(file_content, vbCr)
             str_line = temp_table(0)
             str_part = Split(str_line, ">==>")
+            ReDim Preserve str_part(6)
             Public_mac_reg_name = str_part(0)
             Public_mac_reg_regex = str_part(1)
 
@@ -615,7 +617,8 @@ Public Class flaps_Form_main
         Else
             temp_table = Split(file_content, vbCr)
             ' Each line of this file is a string removed from interface names.
-            ' public_int_names_to_parse must have room for every line or CopyTo throws.
+            ' public_int_names_to_parse grows to hold every line.
+            If temp_table.Length > public_int_names_to_parse.Length Then ReDim public_int_names_to_parse(temp_table.Length - 1)
             temp_table.CopyTo(public_int_names_to_parse, 0)
 
         End If

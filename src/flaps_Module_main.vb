@@ -23,7 +23,8 @@ Module flaps_Module_main
     ''' </summary>
     Public connection_method As String = "snmp"
     ''' <summary>
-    ''' Holds 1001 entries (0 to 1000), about half the size of the tables above.
+    ''' Starts with 1001 entries (0 to 1000), about half the size of the tables above; the start
+    ''' and the options dialog make it longer when the parser list needs it.
     ''' </summary>
     Public public_int_names_to_parse(1000) As String
     Public Public_conn_pass As String 'password used to log onto the switch when using ssh/or telnet

@@ -113,7 +113,10 @@ Public Class SnmpTests
         Run(Sub()
                 Dim form = Fresh()
                 form.Button_start.PerformClick()
+                ' An empty poll period reads as 0 seconds.
+                form.TextBox_time_bp.Text = ""
                 Poll(form, PortLine(1, 1), PortLine(2, 1), MacLine(1), MacLine(2))
+                Assert.Equal(200, form.Timer1.Interval)
                 Assert.Equal({"0", "0", "0", "2"}, {form.TextBox_mac_flaps.Text, form.TextBox_mac_new.Text, form.TextBox_mac_disappears.Text, form.TextBox_mac_current_addresses.Text})
                 Poll(form, PortLine(1, 1), PortLine(2, 2), PortLine(3, 2), MacLine(1), MacLine(2), MacLine(3))
                 Assert.Equal({"1", "1", "0"}, {form.TextBox_mac_flaps.Text, form.TextBox_mac_new.Text, form.TextBox_mac_disappears.Text})

@@ -28,6 +28,52 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Start_takes_short_rows_and_a_long_interface_names_parser_list()
+        Run(Sub()
+                Fresh()
+                File.WriteAllText(Path.Combine(folder, "config", "oid.rgx"), "Short>==>1.3" & vbCr)
+                File.WriteAllText(Path.Combine(folder, "config", "int.rgx"), "Only a name" & vbCr)
+                File.WriteAllText(Path.Combine(folder, "config", "int_name_parser.rgx"), String.Join(vbCr, Enumerable.Range(1, 1500)) & vbCr)
+                flaps.My.Forms.flaps_Form_main = Nothing
+                flaps.My.Forms.flaps_Form_main.Show()
+                Assert.Equal("", Public_oid_int)
+                Assert.Equal("Only a name", Public_int_reg_name)
+                Assert.Equal("1500", public_int_names_to_parse(1499))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Editors_take_short_rows_and_report_a_save_that_fails()
+        Run(Sub()
+                Dim form = Fresh()
+                Dim editors As New Dictionary(Of String, Func(Of Form)) From {
+                    {"oid.rgx", Function() flaps.My.Forms.flaps_Dialog_oid},
+                    {"int_des.rgx", Function() flaps.My.Forms.flaps_Dialog1_int_des},
+                    {"int.rgx", Function() flaps.My.Forms.flaps_Dialog_int},
+                    {"mac.rgx", Function() flaps.My.Forms.flaps_Dialog_mac}}
+                For Each editor In editors
+                    File.WriteAllText(Path.Combine(folder, "config", editor.Key), "Row 1>==>1.3.6.1.2.1" & vbCr & "Row 2" & vbCr & "Row 3" & vbCr)
+                    Dim dialog = editor.Value.Invoke()
+                    dialog.Show()
+                    Assert.Equal("Row 3", dialog.Controls.Find("TextBox_n3", True)(0).Text)
+                    dialog.Close()
+                Next
+                Directory.Delete(Path.Combine(folder, "config"), True)
+                For Each editor In editors
+                    Assert.Equal({"Error: Can't open INI file", "Error: Can't write INI file"}, Answering(Sub()
+                                                                                                         Dim dialog = editor.Value.Invoke()
+                                                                                                         dialog.Show()
+                                                                                                         CType(dialog.Controls.Find("OK_Button", True)(0), Button).PerformClick()
+                                                                                                     End Sub))
+                Next
+                Assert.Equal({"Error: Can't write INI file"}, Answering(Sub()
+                                                                            form.Menu_options.PerformClick()
+                                                                            flaps.My.Forms.flaps_Dialog_options.OK_Button.PerformClick()
+                                                                        End Sub))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Oid_editor_loads_and_saves_six_rows_and_sets_one()
         Run(Sub()
                 Fresh()
@@ -46,6 +92,12 @@ Public Class StartTests
                 Assert.Equal("Custom 2", flaps.My.Forms.flaps_Dialog_options.TextBox_oid_reg.Text)
                 Assert.Equal(".1.2.1.17.7.1.2.2.1.2", Public_oid_mac)
                 Assert.Contains("Custom 2>==>1.3.6.1.2.1.17.4.3.1.2>==> = INTEGER: >==>1.3.6.1.2.1.17.7.1.2.2.1.2>==>", Config("oid.rgx"))
+                editor = flaps.My.Forms.flaps_Dialog_oid
+                editor.Show()
+                editor.TextBox_o1_3.Text = ""
+                editor.TextBox_o2_3.Text = "1.3"
+                editor.Button3.PerformClick()
+                Assert.Equal({"", ""}, {Public_oid_int, Public_oid_mac})
             End Sub)
     End Sub
 
@@ -133,6 +185,11 @@ Public Class StartTests
                 Assert.False(form.Menu_load_int_names.Enabled)
                 Assert.Equal({"Gi", Nothing}, public_int_names_to_parse.Take(2))
                 Assert.Equal("Gi" & vbCr, Config("int_name_parser.rgx"))
+                form.Menu_options.PerformClick()
+                options = flaps.My.Forms.flaps_Dialog_options
+                options.ListBox_int_name_to_parse.Items.AddRange(Enumerable.Range(1, 1001).Select(Function(i) CObj("n" & i)).ToArray())
+                options.OK_Button.PerformClick()
+                Assert.Equal("n1001", public_int_names_to_parse(1001))
             End Sub)
     End Sub
 

@@ -16,7 +16,6 @@ Public Module Ui
     Public ReadOnly table As String = Path.Combine(If(Environment.GetEnvironmentVariable("FLAPS_SWITCH_DIR"), "/tmp/flaps-switch"), "table")
 
     Sub New()
-        Directory.CreateDirectory(Path.Combine(folder, "config"))
         Directory.CreateDirectory(Path.Combine(folder, "temp"))
         Directory.CreateDirectory(Path.Combine(folder, "tools"))
         For Each tool In Directory.GetFiles(Path.Combine(shipped, "tools"))
@@ -56,6 +55,7 @@ Public Module Ui
     ''' with the IP box on 127.0.0.1 and a poll period of 0 seconds.
     ''' </summary>
     Public Function Fresh() As flaps_Form_main
+        Directory.CreateDirectory(Path.Combine(folder, "config"))
         For Each f In Directory.GetFiles(Path.Combine(shipped, "config"))
             File.Copy(f, Path.Combine(folder, "config", Path.GetFileName(f)), True)
         Next
@@ -95,6 +95,22 @@ Public Module Ui
             Thread.Sleep(10)
         Loop
     End Sub
+
+    ''' <summary>Runs body, closing each message box that it shows; returns the boxes' texts in order.</summary>
+    Public Function Answering(body As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Using timer As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                           texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            body()
+        End Using
+        Return texts
+    End Function
 
     ''' <summary>Writes the switch stand-in's table: one line a port, "number name MAC MAC ...".</summary>
     Public Sub SetTable(ParamArray ports() As String)
