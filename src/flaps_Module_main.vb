@@ -12,11 +12,11 @@ Module flaps_Module_main
     ''' </summary>
     Public working_dir As String = System.Environment.CurrentDirectory.ToString()
     ''' <summary>
-    ''' The bound is the top index, so each table holds 2001 entries (0 to 2000). Writing past 2000
-    ''' throws IndexOutOfRangeException.
+    ''' The bound is the top index: the current poll's tables hold 20001 entries (0 to 20000), as
+    ''' the main form's rolling tables do, and int_des_table 2001 (0 to 2000).
     ''' </summary>
-    Public mac_table1(2000) As String
-    Public int_table1(2000) As String
+    Public mac_table1(20000) As String
+    Public int_table1(20000) As String
     Public int_des_table(2000) As String
     ''' <summary>
     ''' Defaults to SNMP until something assigns another method.

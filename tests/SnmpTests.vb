@@ -143,6 +143,11 @@ Public Class SnmpTests
                 Assert.Equal("2", form.TextBox_mac_current_addresses.Text)
                 Assert.Equal("1", form.TextBox_mac_flaps.Text)
                 Assert.Contains("Mac address 00 11 22 33 44 02 flapped from interfae  (index 2) to interface  (index 3)", form.RichTextBox1.Text)
+                ' A big switch's table, with more than 2001 addresses.
+                form.Button_start.PerformClick()
+                Poll(form, Enumerable.Range(1, 2002).SelectMany(Function(i) {PortLine(i, 1), MacLine(i)}).ToArray())
+                form.Button_start.PerformClick()
+                Assert.Equal("2002", form.TextBox_mac_current_addresses.Text)
             End Sub)
     End Sub
 
