@@ -1,30 +1,22 @@
-Imports System.Environment
-Imports System.IO.Path
-Imports System.Drawing.Graphics
-Imports System.Drawing.Point
-Imports System.Math
-
-
 Module flaps_Module_main
     ''' <summary>
     ''' Captured once, when the module is first used. Later changes to the current directory do not
     ''' update it.
     ''' </summary>
-    Public working_dir As String = System.Environment.CurrentDirectory.ToString()
+    Public working_dir As String = System.Environment.CurrentDirectory
     ''' <summary>
     ''' The bound is the top index: the current poll's tables hold 20001 entries (0 to 20000), as
-    ''' the main form's rolling tables do, and int_des_table 2001 (0 to 2000).
+    ''' the main form's rolling tables do.
     ''' </summary>
     Public mac_table1(20000) As String
     Public int_table1(20000) As String
-    Public int_des_table(2000) As String
     ''' <summary>
     ''' Defaults to SNMP until something assigns another method.
     ''' </summary>
     Public connection_method As String = "snmp"
     ''' <summary>
-    ''' Starts with 1001 entries (0 to 1000), about half the size of the tables above; the start
-    ''' and the options dialog make it longer when the parser list needs it.
+    ''' Starts with 1001 entries (0 to 1000); the start and the options dialog make it longer when
+    ''' the parser list needs it.
     ''' </summary>
     Public public_int_names_to_parse(1000) As String
     Public Public_conn_pass As String 'password used to log onto the switch when using ssh/or telnet
