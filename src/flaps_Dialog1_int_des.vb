@@ -109,7 +109,7 @@ Public Class flaps_Dialog1_int_des
         Public_oid_int_des_name = TextBox_n1.Text
         flaps_Dialog_options.TextBox_oid_int_des.Text = TextBox_n1.Text
         Public_oid_int_des_oid = TextBox_r1.Text
-        Public_oid_int_des_seperator = TextBox_s1.Text
+        Public_oid_int_des_separator = TextBox_s1.Text
         save_reg()
         Me.Close()
     End Sub
@@ -118,7 +118,7 @@ Public Class flaps_Dialog1_int_des
         Public_oid_int_des_name = TextBox_n2.Text
         flaps_Dialog_options.TextBox_oid_int_des.Text = TextBox_n2.Text
         Public_oid_int_des_oid = TextBox_r2.Text
-        Public_oid_int_des_seperator = TextBox_s2.Text
+        Public_oid_int_des_separator = TextBox_s2.Text
         save_reg()
         Me.Close()
     End Sub
@@ -127,7 +127,7 @@ Public Class flaps_Dialog1_int_des
         Public_oid_int_des_name = TextBox_n3.Text
         flaps_Dialog_options.TextBox_oid_int_des.Text = TextBox_n3.Text
         Public_oid_int_des_oid = TextBox_r3.Text
-        Public_oid_int_des_seperator = TextBox_s3.Text
+        Public_oid_int_des_separator = TextBox_s3.Text
         save_reg()
         Me.Close()
     End Sub
@@ -136,7 +136,7 @@ Public Class flaps_Dialog1_int_des
         Public_oid_int_des_name = TextBox_n4.Text
         flaps_Dialog_options.TextBox_oid_int_des.Text = TextBox_n4.Text
         Public_oid_int_des_oid = TextBox_r4.Text
-        Public_oid_int_des_seperator = TextBox_s4.Text
+        Public_oid_int_des_separator = TextBox_s4.Text
         save_reg()
         Me.Close()
     End Sub
@@ -145,7 +145,7 @@ Public Class flaps_Dialog1_int_des
         Public_oid_int_des_name = TextBox_n5.Text
         flaps_Dialog_options.TextBox_oid_int_des.Text = TextBox_n5.Text
         Public_oid_int_des_oid = TextBox_r5.Text
-        Public_oid_int_des_seperator = TextBox_s5.Text
+        Public_oid_int_des_separator = TextBox_s5.Text
         save_reg()
         Me.Close()
     End Sub
@@ -154,7 +154,7 @@ Public Class flaps_Dialog1_int_des
         Public_oid_int_des_name = TextBox_n6.Text
         flaps_Dialog_options.TextBox_oid_int_des.Text = TextBox_n6.Text
         Public_oid_int_des_oid = TextBox_r6.Text
-        Public_oid_int_des_seperator = TextBox_s6.Text
+        Public_oid_int_des_separator = TextBox_s6.Text
         save_reg()
         Me.Close()
     End Sub

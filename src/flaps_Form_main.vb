@@ -563,7 +563,7 @@ Public Class flaps_Form_main
             ReDim Preserve str_part(6)
             Public_oid_int_des_name = str_part(0)
             Public_oid_int_des_oid = str_part(1)
-            Public_oid_int_des_seperator = str_part(2)
+            Public_oid_int_des_separator = str_part(2)
 
 
         End If
@@ -681,7 +681,7 @@ Public Class flaps_Form_main
                 ' The text before the separator is split on "." and its last part is the interface
                 ' index. With separator "=", the line "a.b.12=Gi1" stores "Gi1" at index 12. A
                 ' later line for the same index overwrites it.
-                temp_table2 = Split(str_line, Public_oid_int_des_seperator)
+                temp_table2 = Split(str_line, Public_oid_int_des_separator)
                 temp_table3 = Split(temp_table2(0), ".")
                 ' Lines without a separator, without a dotted prefix, or with an index that isn't
                 ' an integer in 0..200000 are skipped.

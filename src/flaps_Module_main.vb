@@ -31,7 +31,7 @@ Module flaps_Module_main
     ' the all ampsersand - interface descriptions .
     Public Public_oid_int_des_name As String
     Public Public_oid_int_des_oid As String
-    Public Public_oid_int_des_seperator As String
+    Public Public_oid_int_des_separator As String
     ' interface oids , regex and info
     Public Public_int_reg_name As String
     Public Public_int_reg_regex As String

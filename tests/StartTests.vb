@@ -20,7 +20,7 @@ Public Class StartTests
                 Assert.Equal(".1.2.1.17.4.3.1.1", Public_oid_mac)
                 Assert.Equal(" = Hex-STRING: ", Public_oid_mac_separator)
                 Assert.Equal("1.3.6.1.2.1.2.2.1.2", Public_oid_int_des_oid)
-                Assert.Equal(" = STRING: ", Public_oid_int_des_seperator)
+                Assert.Equal(" = STRING: ", Public_oid_int_des_separator)
                 Assert.Equal("Gi0/1", Text.RegularExpressions.Regex.Match("Internet  -  0  0011.2233.4455  ARPA   Gi0/1", Public_int_reg_regex).Value)
                 Assert.Equal("0011.2233.4455", Text.RegularExpressions.Regex.Match("Internet  -  0  0011.2233.4455  ARPA   Gi0/1", Public_mac_reg_regex).Value)
                 Assert.Equal("""", public_int_names_to_parse(0))
