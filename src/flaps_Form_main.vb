@@ -2,10 +2,7 @@ Imports System.IO
 Imports System.Text.RegularExpressions
 
 Public Class flaps_Form_main
-    Dim ping_status As Boolean
-    Dim ping_timeout As Integer
-    Dim ping_ip As String
-    Dim ping_is_running As Boolean
+    Dim connect_is_running As Boolean
     Dim need_to_read_shell_output As Boolean
     Dim connection_test As Boolean
     Dim temp_table(20000) As String
@@ -43,12 +40,12 @@ Public Class flaps_Form_main
                 Button_start.Enabled = True
 
             Else
-                ' conncet_to_host sets need_to_read_shell_output, so the next tick reads the
+                ' connect_to_host sets need_to_read_shell_output, so the next tick reads the
                 ' output instead of starting another command.
-                If ping_is_running = False Then
-                    ping_is_running = True
-                    conncet_to_host()
-                    ping_is_running = False
+                If connect_is_running = False Then
+                    connect_is_running = True
+                    connect_to_host()
+                    connect_is_running = False
                 End If
                 Timer1.Enabled = True
             End If
@@ -111,32 +108,26 @@ Public Class flaps_Form_main
         Dim str_text As String = ""
         Dim file_handler As StreamReader
         Dim int_num_found As Integer = 0
-        Dim str_mac_found1 As String
-        Dim str_mac_found2 As String
-        Dim str_line_index As String = ""
-        Dim print_ind1 As Boolean
+        Dim str_mac_found As String
+        Dim str_int_found As String
+        Dim str_history_sign As String = ""
+        Dim flap_found As Boolean
         Dim found_index As Boolean = False
         Dim oid_index_table(200000) As String
         Dim part_str() As String
         Dim temp_str1 As String
         Dim temp_str2 As String
-        Dim temp_str3 As String
-        Dim regex1 As Regex
-        Dim objReaderStream As IOException
+        Dim str_flap_message As String
         Dim str_line As String
         Dim int_temp As Integer
         Dim int_temp1 As Integer
-        Dim int_pos1 As Integer
 
         ' Cannot-open returns without clearing need_to_read_shell_output, so the next tick, 500 ms
         ' later, tries the file again.
-        If connection_method <> "snmp" Then
-            regex1 = New Regex("regularexpression")
-        End If
         'open the shell_output.txt file
         Try
             file_handler = New StreamReader(working_dir & "\temp\shell_output.txt")
-        Catch objReaderStream
+        Catch objReaderStream As IOException
             Exit Sub
         End Try
         If connection_test = False Then
@@ -248,41 +239,41 @@ Public Class flaps_Form_main
         End If
         'compare the mac_table ( the tables created from the cmd output) 
         'with mac_table2 by each mac, looking for interface index flap
-        ' print_ind keep if we found a change or not
+        ' flap_found keeps whether a flap was found or not
 
         If Not (first_loop) And Not (connection_test) Then
             ' Every current address is compared with every previous entry. A flap is the same MAC
             ' text with a different interface value. An address listed twice in the previous table
             ' can add more than one flap per poll.
             For int_temp = 0 To line_index1 - 1
-                str_mac_found1 = mac_table1(int_temp)
-                str_mac_found2 = int_table1(int_temp)
+                str_mac_found = mac_table1(int_temp)
+                str_int_found = int_table1(int_temp)
                 For int_temp1 = 0 To line_index2 - 1
 
-                    If mac_table2(int_temp1) = str_mac_found1 Then
-                        If int_table2(int_temp1) <> str_mac_found2 Then
+                    If mac_table2(int_temp1) = str_mac_found Then
+                        If int_table2(int_temp1) <> str_int_found Then
                             TextBox_mac_flaps.Text = CDbl(TextBox_mac_flaps.Text) + 1
                             int_num_found += 1
-                            temp_str3 = "**** Mac address " & str_mac_found1 & " flapped from interfae " & func_int_des(int_table2(int_temp1)) & " (index " & int_table2(int_temp1) & ") to interface " & func_int_des(str_mac_found2) & " (index " & str_mac_found2 & ")"
-                            str_text &= vbCrLf & timestring & temp_str3
-                            add_to_log(temp_str3)
-                            print_ind1 = True
+                            str_flap_message = "**** Mac address " & str_mac_found & " flapped from interfae " & func_int_des(int_table2(int_temp1)) & " (index " & int_table2(int_temp1) & ") to interface " & func_int_des(str_int_found) & " (index " & str_int_found & ")"
+                            str_text &= vbCrLf & timestring & str_flap_message
+                            add_to_log(str_flap_message)
+                            flap_found = True
                         End If
                     End If
                 Next
             Next
-            If print_ind1 Then
+            If flap_found Then
                 str_text &= vbCrLf
                 ' Adds the poll's flap count with an F to the history line, for example "3F".
-                RichTextBox_status.Text &= CStr(int_num_found) & "F"
+                RichTextBox_status.Text &= int_num_found & "F"
             End If
 
             'checking if number of macs increased or decreasted
             If line_index1 > line_index2 Then
-                TextBox_mac_new.Text = CDbl(TextBox_mac_new.Text) + CDbl(line_index1 - line_index2)
+                TextBox_mac_new.Text = CDbl(TextBox_mac_new.Text) + line_index1 - line_index2
             End If
             If line_index1 < line_index2 Then
-                TextBox_mac_disappears.Text = CDbl(TextBox_mac_disappears.Text) + CDbl(line_index2 - line_index1)
+                TextBox_mac_disappears.Text = CDbl(TextBox_mac_disappears.Text) + line_index2 - line_index1
 
             End If
         Else
@@ -294,11 +285,11 @@ Public Class flaps_Form_main
 
         If Len(TextBox_mac_current_addresses.Text) > 0 Then
             If CDbl(TextBox_mac_current_addresses.Text) > line_index1 Then
-                str_line_index = "-"
+                str_history_sign = "-"
             ElseIf CDbl(TextBox_mac_current_addresses.Text) < line_index1 Then
-                str_line_index = "+"
+                str_history_sign = "+"
             Else
-                str_line_index = "="
+                str_history_sign = "="
             End If
         End If
         TextBox_mac_current_addresses.Text = line_index1
@@ -326,14 +317,12 @@ Public Class flaps_Form_main
                 str_text &= vbCr & timestring & str_host_output
                 str_text &= vbCr & "******************  Test  ********************" & vbCr
                 str_text &= "****** Regex: mac addtress table *******" & vbCr
-                int_pos1 = line_index1
-
-                For int_temp = 0 To int_pos1 - 1
+                For int_temp = 0 To line_index1 - 1
                     str_text &= "int[" & int_temp & "] = " & int_table1(int_temp)
                     str_text &= ", mac[" & int_temp & "]=" & mac_table1(int_temp)
                     str_text &= vbCr
                 Next
-                If int_pos1 = 0 Then
+                If line_index1 = 0 Then
                     str_text &= "No line from the session output maches BOTH int regex and mac regex" & vbCr
                 End If
                 If TextBox_int_des_status.Text = "0" Then
@@ -350,7 +339,7 @@ Public Class flaps_Form_main
 
         file_handler.Close()
         If connection_test = False Then
-            RichTextBox_status.Text &= str_line_index
+            RichTextBox_status.Text &= str_history_sign
         End If
         need_to_read_shell_output = False
         TextBox_connection_status.Text = "Done"
@@ -384,18 +373,17 @@ Public Class flaps_Form_main
         Return Regex.Replace(str_host, "[^A-Za-z0-9\.\-:_]", "")
     End Function
 
-    Private Sub conncet_to_host()
-        Dim str_command As String
-        Dim is_second_community As Boolean = False
+    Private Sub connect_to_host()
+        Dim is_second_walk As Boolean = False
         Dim str_shell_command As String
         Dim str_shell_command2 As String = ""
         Dim str_shell_setting As String = ""
-        Dim temp As String = ""
-        Dim temp_second As String = ""
-        Dim temp2 = " -m "
+        Dim str_shown_command As String = ""
+        Dim str_shown_command2 As String = ""
+        Dim str_commands_option = " -m "
 
         If Len(Public_oid_oid2) > 2 Then
-            is_second_community = True
+            is_second_walk = True
         End If
 
         If connection_method = "snmp" Then
@@ -403,7 +391,7 @@ Public Class flaps_Form_main
             ' outer pair when the text starts with a quote, leaving the quoted tool and output
             ' paths intact.
             str_shell_command = "cmd /c """"" & working_dir & "\tools\snmpwalk"" -Os -c " & public_conn_community & " -v 1 " & func_safe_host(TextBox_conn_ip.Text) & " " & Public_oid_oid & " > """ & working_dir & "\temp\shell_output.txt"""""
-            If (is_second_community) Then
+            If (is_second_walk) Then
                 ' The second walk appends with >> to the file the first walk created with >.
                 str_shell_command2 = "cmd /c """"" & working_dir & "\tools\snmpwalk"" -Os -c " & public_conn_community & " -v 1 " & func_safe_host(TextBox_conn_ip.Text) & " " & Public_oid_oid2 & " >> """ & working_dir & "\temp\shell_output.txt"""""
 
@@ -412,29 +400,29 @@ Public Class flaps_Form_main
             If connection_method = "telnet" Then
                 ' telnet gets the command file on standard input. The other plink methods keep "
                 ' -m " and read it as a script file.
-                temp2 = " < "
+                str_commands_option = " < "
             ElseIf connection_method = "ssh" Then
                 str_shell_setting = " -pw " & Public_conn_pass & " " & Public_conn_user & "@"
             ElseIf connection_method = "rlogin" Then
             ElseIf connection_method = "raw" Then
             End If
-            str_shell_command = "cmd /c """"" & working_dir & "\tools\plink"" -" & connection_method & " " & str_shell_setting & func_safe_host(TextBox_conn_ip.Text) & temp2 & " """ & working_dir & "\temp\commands.txt"" > """ & working_dir & "\temp\shell_output.txt"""""
+            str_shell_command = "cmd /c """"" & working_dir & "\tools\plink"" -" & connection_method & " " & str_shell_setting & func_safe_host(TextBox_conn_ip.Text) & str_commands_option & " """ & working_dir & "\temp\commands.txt"" > """ & working_dir & "\temp\shell_output.txt"""""
         End If
 
         If Public_show_connection_command = True Then
             If connection_method = "snmp" Then
                 ' Masking affects only the text shown in the info box. The command that actually
                 ' runs keeps the real community or password.
-                temp = Replace(str_shell_command, public_conn_community, "******")
-                If (is_second_community) Then
-                    temp_second = Replace(str_shell_command2, public_conn_community, "******")
+                str_shown_command = Replace(str_shell_command, public_conn_community, "******")
+                If (is_second_walk) Then
+                    str_shown_command2 = Replace(str_shell_command2, public_conn_community, "******")
                 End If
             Else
-                temp = Replace(str_shell_command, Public_conn_pass, "******")
+                str_shown_command = Replace(str_shell_command, Public_conn_pass, "******")
             End If
-            RichTextBox1.Text &= vbCr & temp & vbCr
-            If (is_second_community) Then
-                RichTextBox1.Text &= vbCr & temp_second & vbCr
+            RichTextBox1.Text &= vbCr & str_shown_command & vbCr
+            If (is_second_walk) Then
+                RichTextBox1.Text &= vbCr & str_shown_command2 & vbCr
             End If
         End If
         need_to_read_shell_output = True
@@ -443,29 +431,26 @@ Public Class flaps_Form_main
             ' The first walk is waited for only when a second walk follows, so the append can't
             ' start before the first file exists. The last command is never waited for, and its
             ' output is read on the next tick.
-            str_command = Shell(str_shell_command, AppWinStyle.Hide, is_second_community)
-            If Len(Public_oid_oid2) > 2 Then
-                str_command = Shell(str_shell_command2, AppWinStyle.Hide, False)
+            Shell(str_shell_command, AppWinStyle.Hide, is_second_walk)
+            If is_second_walk Then
+                Shell(str_shell_command2, AppWinStyle.Hide, False)
             End If
         Else
-            str_command = Shell(str_shell_command, AppWinStyle.MinimizedNoFocus)
+            Shell(str_shell_command, AppWinStyle.MinimizedNoFocus)
         End If
         TextBox_connection_status.Text = "waiting for host output"
     End Sub
 
     Public Function func_regex(ByVal str As String, ByVal regex_str As String) As String
 
-        Dim regex_obj As New Regex(regex_str)
-        Dim match_obj As Match
-        match_obj = regex_obj.Match(str)
-        Return match_obj.Value
+        Return New Regex(regex_str).Match(str).Value
 
     End Function
 
     Private Sub flaps_Form_main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim str_line As String
         Dim file_content As String
-        Dim str_part(4) As String
+        Dim str_part() As String
         Dim file_handler As StreamReader
         Dim err_str As String
 
@@ -625,24 +610,17 @@ Public Class flaps_Form_main
 
     End Sub
 
-    Private Sub RadioButton_snmp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
-
     Private Sub func_load_int_names_read_output()
         Dim str_line As String
         Dim str_host_output As String
         Dim str_text As String
         Dim file_handler As StreamReader
-        Dim print_ind1 As Boolean = False
-        Dim temp_str_count As String
-        Dim temp_table2(2) As String
-        Dim temp_table3(20) As String
-        Dim work_table1(2000) As String
+        Dim str_part() As String
+        Dim oid_part() As String
         Dim highest_interface_id = 0
         Dim debug_output As String = ""
         Dim str_temp As String
-        Dim int_que_str As Integer = public_int_names_to_parse.Length()
+        Dim int_parser_count As Integer = public_int_names_to_parse.Length()
         Dim temp_oid_int_des_name As String
         Dim interface_index As Integer
         Dim timestring As String = Date.Now.ToString & ": "
@@ -668,8 +646,6 @@ Public Class flaps_Form_main
             add_to_log(str_text)
             RichTextBox1.Text &= vbCrLf & timestring & str_text
         Else
-            temp_str_count = 0
-
             temp_table = Split(str_host_output, vbCr)
 
             'searching to chech if this line contains vaild int and int info
@@ -681,13 +657,13 @@ Public Class flaps_Form_main
                 ' The text before the separator is split on "." and its last part is the interface
                 ' index. With separator "=", the line "a.b.12=Gi1" stores "Gi1" at index 12. A
                 ' later line for the same index overwrites it.
-                temp_table2 = Split(str_line, Public_oid_int_des_separator)
-                temp_table3 = Split(temp_table2(0), ".")
+                str_part = Split(str_line, Public_oid_int_des_separator)
+                oid_part = Split(str_part(0), ".")
                 ' Lines without a separator, without a dotted prefix, or with an index that isn't
                 ' an integer in 0..200000 are skipped.
-                If UBound(temp_table3) > 0 AndAlso UBound(temp_table2) > 0 AndAlso Integer.TryParse(temp_table3(UBound(temp_table3)), interface_index) AndAlso interface_index >= 0 AndAlso interface_index <= UBound(int_des_table) Then
-                    temp_oid_int_des_name = temp_table2(1)
-                    For int_temp = 0 To int_que_str - 1
+                If UBound(oid_part) > 0 AndAlso UBound(str_part) > 0 AndAlso Integer.TryParse(oid_part(UBound(oid_part)), interface_index) AndAlso interface_index >= 0 AndAlso interface_index <= UBound(int_des_table) Then
+                    temp_oid_int_des_name = str_part(1)
+                    For int_temp = 0 To int_parser_count - 1
 
                         If Len(public_int_names_to_parse(int_temp)) > 0 Then
                             ' Parser strings are removed in file order. The first empty entry ends
@@ -745,7 +721,7 @@ Public Class flaps_Form_main
 
         ' Interface names belong to one host, so any edit of the address discards them.
         Array.Clear(int_des_table, 0, int_des_table.Length)
-        TextBox_int_des_status.Text = CStr(0)
+        TextBox_int_des_status.Text = "0"
         TextBox_int_des_status.ForeColor = Color.Red
 
     End Sub
@@ -805,30 +781,29 @@ Public Class flaps_Form_main
         If connection_method <> "snmp" Then
             write_commands_to_file()
         End If
-        conncet_to_host()
+        connect_to_host()
         Timer1.Enabled = True
 
     End Sub
 
     Private Sub load_int_names()
         Dim str_shell_command As String
-        Dim shell_str_temp As String = ""
-        Dim temp_output As String
+        Dim str_shown_command As String = ""
         Button_start.Enabled = False
         add_to_log("Load interfaces names started to - " & TextBox_conn_ip.Text & " method= " & connection_method)
 
         ' This always uses snmpwalk, whatever the connection method.
         str_shell_command = "cmd /c """"" & working_dir & "\tools\snmpwalk"" -Os -c " & public_conn_community & " -v 1 " & func_safe_host(TextBox_conn_ip.Text) & " " & Public_oid_int_des_oid & " > """ & working_dir & "\temp\shell_output.txt"""""
         If Public_show_connection_command = True Then
-            shell_str_temp = Replace(str_shell_command, public_conn_community, "******")
+            str_shown_command = Replace(str_shell_command, public_conn_community, "******")
 
-            RichTextBox1.Text &= vbCr & shell_str_temp & vbCr
+            RichTextBox1.Text &= vbCr & str_shown_command & vbCr
         End If
 
         TextBox_connection_status.Text = "Connecting to host"
         ' Waiting for snmpwalk to exit lets the output be read straight away instead of on a timer
         ' tick.
-        temp_output = Shell(str_shell_command, AppWinStyle.Hide, True)
+        Shell(str_shell_command, AppWinStyle.Hide, True)
 
         TextBox_connection_status.Text = "waiting for host output"
         func_load_int_names_read_output()
