@@ -53,43 +53,42 @@ Public Class flaps_Dialog1_int_des
             MessageBox.Show("Error: Can't read INI file")
             Exit Sub
         End If
-        Dim sa(2), ss() As String
-        Dim st As String
-        Dim li As Integer
-        ReDim ss(10)
+        Dim str_part(), file_lines() As String
+        Dim str_line As String
+        Dim row_number As Integer
         ' The carriage return after row six leaves a seventh, empty piece. Case Else stops there,
         ' so anything after the sixth record is ignored.
-        ss = Split(fileContents, Chr(13))
-        For Each st In ss
-            li = li + 1
-            sa = Split(st, ">==>")
+        file_lines = Split(fileContents, Chr(13))
+        For Each str_line In file_lines
+            row_number = row_number + 1
+            str_part = Split(str_line, ">==>")
             ' Fields missing from a row leave their boxes empty.
-            ReDim Preserve sa(2)
-            Select Case li
+            ReDim Preserve str_part(2)
+            Select Case row_number
                 Case 1
-                    TextBox_n1.Text = sa(0)
-                    TextBox_r1.Text = sa(1)
-                    TextBox_s1.Text = sa(2)
+                    TextBox_n1.Text = str_part(0)
+                    TextBox_r1.Text = str_part(1)
+                    TextBox_s1.Text = str_part(2)
                 Case 2
-                    TextBox_n2.Text = sa(0)
-                    TextBox_r2.Text = sa(1)
-                    TextBox_s2.Text = sa(2)
+                    TextBox_n2.Text = str_part(0)
+                    TextBox_r2.Text = str_part(1)
+                    TextBox_s2.Text = str_part(2)
                 Case 3
-                    TextBox_n3.Text = sa(0)
-                    TextBox_r3.Text = sa(1)
-                    TextBox_s3.Text = sa(2)
+                    TextBox_n3.Text = str_part(0)
+                    TextBox_r3.Text = str_part(1)
+                    TextBox_s3.Text = str_part(2)
                 Case 4
-                    TextBox_n4.Text = sa(0)
-                    TextBox_r4.Text = sa(1)
-                    TextBox_s4.Text = sa(2)
+                    TextBox_n4.Text = str_part(0)
+                    TextBox_r4.Text = str_part(1)
+                    TextBox_s4.Text = str_part(2)
                 Case 5
-                    TextBox_n5.Text = sa(0)
-                    TextBox_r5.Text = sa(1)
-                    TextBox_s5.Text = sa(2)
+                    TextBox_n5.Text = str_part(0)
+                    TextBox_r5.Text = str_part(1)
+                    TextBox_s5.Text = str_part(2)
                 Case 6
-                    TextBox_n6.Text = sa(0)
-                    TextBox_r6.Text = sa(1)
-                    TextBox_s6.Text = sa(2)
+                    TextBox_n6.Text = str_part(0)
+                    TextBox_r6.Text = str_part(1)
+                    TextBox_s6.Text = str_part(2)
                 Case Else
                     Exit For
             End Select

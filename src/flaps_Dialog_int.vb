@@ -30,13 +30,12 @@ Public Class flaps_Dialog_int
 
     Private Sub flaps_Dialog_int_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim myStreamReader As System.IO.StreamReader
-        Dim tmp3, tmp4 As String, anzahl As Integer
-        ' Split replaces these arrays, so the declared sizes limit nothing.
-        Dim aout(2) As String
-        Dim Public_Arr_reg(10) As String
+        Dim file_content, str_line As String, row_number As Integer
+        Dim str_part() As String
+        Dim file_lines() As String
         ' Taken from the current directory at load time, not the program's folder; save_reg writes
         ' back to the same place.
-        working_dir = System.Environment.CurrentDirectory().ToString
+        working_dir = System.Environment.CurrentDirectory
 
         Try
             myStreamReader = New System.IO.StreamReader(working_dir & "\config\int.rgx")
@@ -46,50 +45,50 @@ Public Class flaps_Dialog_int
         End Try
 
 
-        tmp3 = myStreamReader.ReadToEnd
+        file_content = myStreamReader.ReadToEnd
 
         myStreamReader.Close()
-        If Len(tmp3) = 0 Then
+        If Len(file_content) = 0 Then
             MessageBox.Show("Error: Can't read INI file")
             Exit Sub
 
         End If
 
         ' Six CR-terminated lines split into seven pieces; the last is empty and falls to Case
-        ' Else, so it never reaches aout(1).
-        Public_Arr_reg = Split(tmp3, Chr(13))
-        For Each tmp4 In Public_Arr_reg
-            anzahl += 1
+        ' Else, so it never reaches str_part(1).
+        file_lines = Split(file_content, Chr(13))
+        For Each str_line In file_lines
+            row_number += 1
             ' A line without ">==>" leaves its regex box empty. A separator inside the name or
             ' regex shifts or cuts the text on reload.
-            aout = Split(tmp4, ">==>")
-            ReDim Preserve aout(1)
+            str_part = Split(str_line, ">==>")
+            ReDim Preserve str_part(1)
 
-            Select Case anzahl
+            Select Case row_number
 
                 Case 1
-                    TextBox_n1.Text = aout(0)
-                    TextBox_r1.Text = aout(1)
+                    TextBox_n1.Text = str_part(0)
+                    TextBox_r1.Text = str_part(1)
 
                 Case 2
-                    TextBox_n2.Text = aout(0)
-                    TextBox_r2.Text = aout(1)
+                    TextBox_n2.Text = str_part(0)
+                    TextBox_r2.Text = str_part(1)
 
                 Case 3
-                    TextBox_n3.Text = aout(0)
-                    TextBox_r3.Text = aout(1)
+                    TextBox_n3.Text = str_part(0)
+                    TextBox_r3.Text = str_part(1)
 
                 Case 4
-                    TextBox_n4.Text = aout(0)
-                    TextBox_r4.Text = aout(1)
+                    TextBox_n4.Text = str_part(0)
+                    TextBox_r4.Text = str_part(1)
 
                 Case 5
-                    TextBox_n5.Text = aout(0)
-                    TextBox_r5.Text = aout(1)
+                    TextBox_n5.Text = str_part(0)
+                    TextBox_r5.Text = str_part(1)
 
                 Case 6
-                    TextBox_n6.Text = aout(0)
-                    TextBox_r6.Text = aout(1)
+                    TextBox_n6.Text = str_part(0)
+                    TextBox_r6.Text = str_part(1)
 
                 Case Else
                     Exit Sub

@@ -42,14 +42,14 @@ Public Class flaps_Dialog_mac
 
     Private Sub flaps_Dialog_mac_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim sStreamReader As System.IO.StreamReader
-        Dim str_list(2) As String
-        Dim arr(10) As String
+        Dim str_list() As String
+        Dim file_lines() As String
         Dim rowcount As Integer
         Dim buffer As String
-        Dim s As String
+        Dim str_line As String
 
         ' This follows the process working directory, not the executable's folder.
-        working_dir = Environment.CurrentDirectory.ToString
+        working_dir = Environment.CurrentDirectory
 
         Try
             sStreamReader = New System.IO.StreamReader(working_dir & "\config\mac.rgx")
@@ -70,13 +70,13 @@ Public Class flaps_Dialog_mac
 
         ' The file ends with a trailing vbCr, so six saved rows split into seven elements; the
         ' seventh is empty and reaches Case Else.
-        arr = Split(buffer, vbCr) ' the buffer is splited into lines
+        file_lines = Split(buffer, vbCr) ' the buffer is splited into lines
 
-        For Each s In arr ' Each lines go to the string S, the string S is clipped into peaces in str_list()
+        For Each str_line In file_lines ' Each line goes to str_line, which is clipped into pieces in str_list()
             rowcount = rowcount + 1 ' counts the lines
 
             ' A line without ">==>" leaves its regex box empty.
-            str_list = Split(s, ">==>") ' Spliting the lines to peaces
+            str_list = Split(str_line, ">==>") ' Spliting the lines to peaces
             ReDim Preserve str_list(1)
 
             Select Case rowcount

@@ -40,12 +40,12 @@ Public Class flaps_Dialog_oid
     Private Sub flaps_Dialog_oid_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim objREader As System.IO.StreamReader
         Dim strInput As String
-        Dim tmp1() As String = New String(4) {}
-        Dim tmp2() As String = New String(10) {}
+        Dim str_part() As String
+        Dim file_lines() As String
         Dim i As Integer
         ' Set before the file is opened, so Apply and OK still know where to save after a failed
         ' load.
-        working_dir = System.Environment.CurrentDirectory.ToString
+        working_dir = System.Environment.CurrentDirectory
         Try
             objREader = New System.IO.StreamReader(working_dir & "\config\oid.rgx")
         Catch Excep As System.IO.IOException
@@ -63,72 +63,71 @@ Public Class flaps_Dialog_oid
 
         ' A file ending in vbCr yields a seventh, empty element after six rows. Case Else stops
         ' there, and any rows past six are ignored.
-        tmp2 = Split(strInput, vbCr)
-        Dim x As String
-        For Each x In tmp2
+        file_lines = Split(strInput, vbCr)
+        For Each str_line As String In file_lines
             i = i + 1
             ' Fields missing from one of the first six rows leave their boxes empty.
-            tmp1 = Split(x, ">==>")
-            ReDim Preserve tmp1(6)
+            str_part = Split(str_line, ">==>")
+            ReDim Preserve str_part(6)
             Select Case i
                 Case 1
-                    TextBox_n1.Text = tmp1(0)
-                    TextBox_o1_1.Text = tmp1(1)
-                    TextBox_is1.Text = tmp1(2)
-                    TextBox_o2_1.Text = tmp1(3)
-                    TextBox_ms1.Text = tmp1(4)
-                    TextBox_o3_1.Text = tmp1(5)
-                    TextBox_vs1.Text = tmp1(6)
+                    TextBox_n1.Text = str_part(0)
+                    TextBox_o1_1.Text = str_part(1)
+                    TextBox_is1.Text = str_part(2)
+                    TextBox_o2_1.Text = str_part(3)
+                    TextBox_ms1.Text = str_part(4)
+                    TextBox_o3_1.Text = str_part(5)
+                    TextBox_vs1.Text = str_part(6)
 
                 Case 2
-                    TextBox_n2.Text = tmp1(0)
-                    TextBox_o1_2.Text = tmp1(1)
-                    TextBox_is2.Text = tmp1(2)
-                    TextBox_o2_2.Text = tmp1(3)
-                    TextBox_ms2.Text = tmp1(4)
-                    TextBox_o3_2.Text = tmp1(5)
-                    TextBox_vs2.Text = tmp1(6)
+                    TextBox_n2.Text = str_part(0)
+                    TextBox_o1_2.Text = str_part(1)
+                    TextBox_is2.Text = str_part(2)
+                    TextBox_o2_2.Text = str_part(3)
+                    TextBox_ms2.Text = str_part(4)
+                    TextBox_o3_2.Text = str_part(5)
+                    TextBox_vs2.Text = str_part(6)
 
                 Case 3
-                    TextBox_n3.Text = tmp1(0)
-                    TextBox_o1_3.Text = tmp1(1)
-                    TextBox_is3.Text = tmp1(2)
-                    TextBox_o2_3.Text = tmp1(3)
-                    TextBox_ms3.Text = tmp1(4)
-                    TextBox_o3_3.Text = tmp1(5)
-                    TextBox_vs3.Text = tmp1(6)
+                    TextBox_n3.Text = str_part(0)
+                    TextBox_o1_3.Text = str_part(1)
+                    TextBox_is3.Text = str_part(2)
+                    TextBox_o2_3.Text = str_part(3)
+                    TextBox_ms3.Text = str_part(4)
+                    TextBox_o3_3.Text = str_part(5)
+                    TextBox_vs3.Text = str_part(6)
 
                 Case 4
-                    TextBox_n4.Text = tmp1(0)
-                    TextBox_o1_4.Text = tmp1(1)
-                    TextBox_is4.Text = tmp1(2)
-                    TextBox_o2_4.Text = tmp1(3)
-                    TextBox_ms4.Text = tmp1(4)
-                    TextBox_o3_4.Text = tmp1(5)
-                    TextBox_vs4.Text = tmp1(6)
+                    TextBox_n4.Text = str_part(0)
+                    TextBox_o1_4.Text = str_part(1)
+                    TextBox_is4.Text = str_part(2)
+                    TextBox_o2_4.Text = str_part(3)
+                    TextBox_ms4.Text = str_part(4)
+                    TextBox_o3_4.Text = str_part(5)
+                    TextBox_vs4.Text = str_part(6)
 
                 Case 5
-                    TextBox_n5.Text = tmp1(0)
-                    TextBox_o1_5.Text = tmp1(1)
-                    TextBox_is5.Text = tmp1(2)
-                    TextBox_o2_5.Text = tmp1(3)
-                    TextBox_ms5.Text = tmp1(4)
-                    TextBox_o3_5.Text = tmp1(5)
-                    TextBox_vs5.Text = tmp1(6)
+                    TextBox_n5.Text = str_part(0)
+                    TextBox_o1_5.Text = str_part(1)
+                    TextBox_is5.Text = str_part(2)
+                    TextBox_o2_5.Text = str_part(3)
+                    TextBox_ms5.Text = str_part(4)
+                    TextBox_o3_5.Text = str_part(5)
+                    TextBox_vs5.Text = str_part(6)
 
                 Case 6
-                    TextBox_n6.Text = tmp1(0)
-                    TextBox_o1_6.Text = tmp1(1)
-                    TextBox_is6.Text = tmp1(2)
-                    TextBox_o2_6.Text = tmp1(3)
-                    TextBox_ms6.Text = tmp1(4)
-                    TextBox_o3_6.Text = tmp1(5)
-                    TextBox_vs6.Text = tmp1(6)
+                    TextBox_n6.Text = str_part(0)
+                    TextBox_o1_6.Text = str_part(1)
+                    TextBox_is6.Text = str_part(2)
+                    TextBox_o2_6.Text = str_part(3)
+                    TextBox_ms6.Text = str_part(4)
+                    TextBox_o3_6.Text = str_part(5)
+                    TextBox_vs6.Text = str_part(6)
 
                 Case Else
                     Exit Sub
             End Select
-        Next x
+        Next str_line
     End Sub
 
     ''' <summary>

@@ -134,15 +134,15 @@ Public Class flaps_Dialog_options
 
             ' This overwrites the whole file with the current list.
             Try
-                Dim ffile As New System.IO.StreamWriter(working_dir & "\config\int_name_parser.rgx")
+                Dim file_handler As New System.IO.StreamWriter(working_dir & "\config\int_name_parser.rgx")
                 Dim j As Integer
                 For j = 0 To public_int_names_to_parse.Length - 1
                     ' Empty slots are skipped, and each entry ends with a lone carriage return.
                     If Len(public_int_names_to_parse(j)) > 0 Then
-                        ffile.Write(public_int_names_to_parse(j) & vbCr)
+                        file_handler.Write(public_int_names_to_parse(j) & vbCr)
                     End If
                 Next
-                ffile.Close()
+                file_handler.Close()
             Catch ex As System.IO.IOException
                 MessageBox.Show("Error: Can't write INI file")
             End Try
