@@ -5,7 +5,7 @@ Public Class flaps_Form_main
     Dim connect_is_running As Boolean
     Dim need_to_read_shell_output As Boolean
     Dim connection_test As Boolean
-    Dim temp_table(20000) As String
+    Dim temp_table() As String
     Dim line_table(20000) As String
     Dim mac_table2(20000) As String
     Dim int_table2(20000) As String
