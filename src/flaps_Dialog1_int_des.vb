@@ -27,12 +27,12 @@ Public Class flaps_Dialog1_int_des
             MessageBox.Show("Error: Can't write INI file")
             Exit Sub
         End Try
-        stm.Write(TextBox_n1.Text & ">==>" & TextBox_r1.Text & ">==>" & TextBox_s1.Text & Chr(13))
-        stm.Write(TextBox_n2.Text & ">==>" & TextBox_r2.Text & ">==>" & TextBox_s2.Text & Chr(13))
-        stm.Write(TextBox_n3.Text & ">==>" & TextBox_r3.Text & ">==>" & TextBox_s3.Text & Chr(13))
-        stm.Write(TextBox_n4.Text & ">==>" & TextBox_r4.Text & ">==>" & TextBox_s4.Text & Chr(13))
-        stm.Write(TextBox_n5.Text & ">==>" & TextBox_r5.Text & ">==>" & TextBox_s5.Text & Chr(13))
-        stm.Write(TextBox_n6.Text & ">==>" & TextBox_r6.Text & ">==>" & TextBox_s6.Text & Chr(13))
+        stm.Write(TextBox_n1.Text & ">==>" & TextBox_r1.Text & ">==>" & TextBox_s1.Text & vbCr)
+        stm.Write(TextBox_n2.Text & ">==>" & TextBox_r2.Text & ">==>" & TextBox_s2.Text & vbCr)
+        stm.Write(TextBox_n3.Text & ">==>" & TextBox_r3.Text & ">==>" & TextBox_s3.Text & vbCr)
+        stm.Write(TextBox_n4.Text & ">==>" & TextBox_r4.Text & ">==>" & TextBox_s4.Text & vbCr)
+        stm.Write(TextBox_n5.Text & ">==>" & TextBox_r5.Text & ">==>" & TextBox_s5.Text & vbCr)
+        stm.Write(TextBox_n6.Text & ">==>" & TextBox_r6.Text & ">==>" & TextBox_s6.Text & vbCr)
         stm.Close()
     End Sub
 
@@ -58,7 +58,7 @@ Public Class flaps_Dialog1_int_des
         Dim row_number As Integer
         ' The carriage return after row six leaves a seventh, empty piece. Case Else stops there,
         ' so anything after the sixth record is ignored.
-        file_lines = Split(fileContents, Chr(13))
+        file_lines = Split(fileContents, vbCr)
         For Each str_line In file_lines
             row_number = row_number + 1
             str_part = Split(str_line, ">==>")

@@ -15,12 +15,12 @@ Public Class flaps_Dialog_int
             MessageBox.Show("Error: Can't write INI file")
             Exit Sub
         End Try
-        myStreamWriter.Write(TextBox_n1.Text & ">==>" & TextBox_r1.Text & Chr(13))
-        myStreamWriter.Write(TextBox_n2.Text & ">==>" & TextBox_r2.Text & Chr(13))
-        myStreamWriter.Write(TextBox_n3.Text & ">==>" & TextBox_r3.Text & Chr(13))
-        myStreamWriter.Write(TextBox_n4.Text & ">==>" & TextBox_r4.Text & Chr(13))
-        myStreamWriter.Write(TextBox_n5.Text & ">==>" & TextBox_r5.Text & Chr(13))
-        myStreamWriter.Write(TextBox_n6.Text & ">==>" & TextBox_r6.Text & Chr(13))
+        myStreamWriter.Write(TextBox_n1.Text & ">==>" & TextBox_r1.Text & vbCr)
+        myStreamWriter.Write(TextBox_n2.Text & ">==>" & TextBox_r2.Text & vbCr)
+        myStreamWriter.Write(TextBox_n3.Text & ">==>" & TextBox_r3.Text & vbCr)
+        myStreamWriter.Write(TextBox_n4.Text & ">==>" & TextBox_r4.Text & vbCr)
+        myStreamWriter.Write(TextBox_n5.Text & ">==>" & TextBox_r5.Text & vbCr)
+        myStreamWriter.Write(TextBox_n6.Text & ">==>" & TextBox_r6.Text & vbCr)
         myStreamWriter.Close()
     End Sub
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
@@ -56,7 +56,7 @@ Public Class flaps_Dialog_int
 
         ' Six CR-terminated lines split into seven pieces; the last is empty and falls to Case
         ' Else, so it never reaches str_part(1).
-        file_lines = Split(file_content, Chr(13))
+        file_lines = Split(file_content, vbCr)
         For Each str_line In file_lines
             row_number += 1
             ' A line without ">==>" leaves its regex box empty. A separator inside the name or
